@@ -1,0 +1,13 @@
+Public Class frmWidescreen
+
+    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
+        ' Appends to the editor text, never replaces it: "An" writes toggle_widescreen 1, "Aus"
+        ' writes 0, ending with Chr(13) only.
+        If RadioButton1.Checked = True Then frmMain.RichTextBox2.Text += "02A3: toggle_widescreen 1" & Chr(13) Else frmMain.RichTextBox2.Text += "02A3: toggle_widescreen 0" & Chr(13)
+        Me.Close()
+    End Sub
+
+    Private Sub KryptonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
+        Me.Close()
+    End Sub
+End Class
