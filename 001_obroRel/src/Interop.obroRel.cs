@@ -188,11 +188,80 @@ namespace obroRel
             this.m_ConnectionPointContainer = ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(obj0));
         }
         
+        event __PopUp_ClickEventHandler __PopUp_Event.Click
+        {
+            add
+            {
+                this.add_Click(value);
+            }
+            remove
+            {
+                this.remove_Click(value);
+            }
+        }
+        
         public void Dispose()
         {
             this.Finalize();
             System.GC.SuppressFinalize(this);
         }
+        
+        /// <summary>
+        /// Unadvises every sink still in the list and releases the connection point. Dispose
+        /// calls it; before the first add_Click and after the last remove_Click there is nothing
+        /// to release.
+        /// </summary>
+        public void Finalize()
+        {
+            System.Threading.Monitor.Enter(this);
+            try
+            {
+                if ((this.m_ConnectionPoint != null))
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    int index = 0;
+                    if ((0 < count))
+                    {
+                        do
+                        {
+                            __PopUp_SinkHelper sinkHelper = ((__PopUp_SinkHelper)(this.m_aEventSinkHelpers[index]));
+                            this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                            index = (index + 1);
+                        }
+                        while ((index < count));
+                    }
+                    Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                    this.m_ConnectionPoint = null;
+                    this.m_aEventSinkHelpers = null;
+                }
+            }
+            finally
+            {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+    }
+    
+    /// <summary>
+    /// The .NET face of the __PopUp source interface. ComEventInterface hands add and remove of
+    /// Click to __PopUp_EventProvider, which wires them to the component's connection point.
+    /// </summary>
+    [ComVisible(false)]
+    [TypeLibType(((short)(16)))]
+    [ComEventInterface(typeof(__PopUp), typeof(__PopUp_EventProvider))]
+    public interface __PopUp_Event
+    {
+        event __PopUp_ClickEventHandler Click;
+    }
+    
+    /// <summary>
+    /// The coclass interface of InitClass: New Init creates an InitClass.
+    /// </summary>
+    [ComImport()]
+    [Guid("239F1E91-69A2-4E2C-ACAA-34A7FE515AF7")]
+    [CoClass(typeof(InitClass))]
+    public interface Init : _Init
+    {
     }
     
     /// <summary>
@@ -237,6 +306,18 @@ namespace obroRel
             [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
             get;
         }
+    }
+    
+    /// <summary>
+    /// The coclass interface of PopUpClass: New PopUp creates a PopUpClass. It declares nothing of
+    /// its own; its members are those of PopUp___v1, the fullest interface, whose GUID it carries,
+    /// and the Click event of __PopUp_Event.
+    /// </summary>
+    [ComImport()]
+    [Guid("CA94419E-B674-435E-A44D-63598DD83A08")]
+    [CoClass(typeof(PopUpClass))]
+    public interface PopUp : PopUp___v1, __PopUp_Event
+    {
     }
     
     /// <summary>
@@ -305,6 +386,221 @@ namespace obroRel
         [DispId(1610809386)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern bool Init([In()] [MarshalAs(UnmanagedType.BStr)] string sInit);
+        
+        /// <summary>
+        /// The properties below come from PopUp___v1, which PopUp derives from. Their DispIds
+        /// equal the ones there.
+        /// </summary>
+        [DispId(1745027108)]
+        public virtual extern StdFont MenuFont
+        {
+            [DispId(1745027108)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+            [DispId(1745027108)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: MarshalAs(UnmanagedType.Interface)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027107)]
+        [ComAliasName("stdole.OLE_COLOR")]
+        public virtual extern uint BackColor
+        {
+            [DispId(1745027107)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [DispId(1745027107)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027106)]
+        [ComAliasName("stdole.OLE_COLOR")]
+        public virtual extern uint BackColorChecked
+        {
+            [DispId(1745027106)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [DispId(1745027106)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027105)]
+        [ComAliasName("stdole.OLE_COLOR")]
+        public virtual extern uint BackColorHover
+        {
+            [DispId(1745027105)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [DispId(1745027105)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027104)]
+        [ComAliasName("stdole.OLE_COLOR")]
+        public virtual extern uint BorderColor
+        {
+            [DispId(1745027104)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [DispId(1745027104)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027103)]
+        [ComAliasName("stdole.OLE_COLOR")]
+        public virtual extern uint CheckMarkColorFrom
+        {
+            [DispId(1745027103)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [DispId(1745027103)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027102)]
+        [ComAliasName("stdole.OLE_COLOR")]
+        public virtual extern uint CheckMarkColorTo
+        {
+            [DispId(1745027102)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [DispId(1745027102)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027101)]
+        [ComAliasName("stdole.OLE_COLOR")]
+        public virtual extern uint ForeColor
+        {
+            [DispId(1745027101)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [DispId(1745027101)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027100)]
+        [ComAliasName("stdole.OLE_COLOR")]
+        public virtual extern uint ForeColorHover
+        {
+            [DispId(1745027100)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [DispId(1745027100)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027099)]
+        public virtual extern obroRelMenuStyle Style
+        {
+            [DispId(1745027099)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [DispId(1745027099)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027098)]
+        [ComAliasName("stdole.OLE_COLOR")]
+        public virtual extern uint MaskColor
+        {
+            [DispId(1745027098)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: ComAliasName("stdole.OLE_COLOR")]
+            get;
+            [DispId(1745027098)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: ComAliasName("stdole.OLE_COLOR")]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027097)]
+        public virtual extern bool UseMaskColor
+        {
+            [DispId(1745027097)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [DispId(1745027097)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027096)]
+        public virtual extern object ImageList
+        {
+            [DispId(1745027096)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [return: MarshalAs(UnmanagedType.IDispatch)]
+            get;
+            [DispId(1745027096)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: MarshalAs(UnmanagedType.IDispatch)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027095)]
+        [IndexerName("ItemChecked")]
+        public virtual extern bool this[[In()] [MarshalAs(UnmanagedType.BStr)] string vKey]
+        {
+            [DispId(1745027095)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            get;
+            [DispId(1745027095)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        [DispId(1745027115)]
+        public virtual extern int hwnd
+        {
+            [DispId(1745027115)]
+            [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+            [param: In()]
+            set;
+        }
+        
+        public virtual extern event __PopUp_ClickEventHandler Click;
     }
     
     [ComImport()]
