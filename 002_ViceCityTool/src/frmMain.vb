@@ -115,7 +115,7 @@ Public Class frmMain
         ' Nothing.
         oPopUp = New obroRel.PopUp
         oPopUp.Init("YOUR-OBROREL-LICENSE-KEY")
-        oPopUp.Style = obroRel.obroRelMenuStyle.ppGDIPlus
+        oPopUp.Style = obroRel.obroRelMenuStyle.popVistaStyle
     End Sub
 
     Private Sub ÜberUnsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÜberUnsToolStripMenuItem.Click
@@ -147,7 +147,7 @@ Public Class frmMain
                 ' Only a positive ID counts as a choice. The action is picked by key, not by ID.
                 menuID = .Show
                 If menuID > 0 Then
-                    menuKey = .KeyFromID(menuID)
+                    menuKey = .get_KeyFromID(menuID)
                     If menuKey = "mnuExit" Then
                         Application.Exit()
                     End If

@@ -22,7 +22,7 @@ Public Class frmMission
         Dim txt As StreamReader
         oPopUp = New obroRel.PopUpClass
         oPopUp.Init("XXXXXX-XXXXXX-XXXXXX-XXXXXX")
-        oPopUp.Style = obroRel.obroRelMenuStyle.XPStyle
+        oPopUp.Style = obroRel.obroRelMenuStyle.popXPStyle
         ' "info.txt" is a relative path, resolved against the current working directory.
         If My.Computer.FileSystem.FileExists("info.txt") Then
             txt = New StreamReader("info.txt")
@@ -72,7 +72,7 @@ Public Class frmMission
                 .AddItem("Schließen", "mnuExit", , 6953)
                 i = .Show
                 If i > 0 Then
-                    Select Case .KeyFromID(i)
+                    Select Case .get_KeyFromID(i)
                         Case "mnuCopy"
                             If txtInfo.SelectedText <> "" Then
                                 My.Computer.Clipboard.SetText(txtInfo.SelectedText)
