@@ -106,6 +106,9 @@ namespace obroRel.StandIn
                 menu.Closed += delegate { open = false; };
                 Point mouse = Control.MousePosition;
                 menu.Show(new Point(x == -1 ? mouse.X : x, y == -1 ? mouse.Y : y));
+                // Like a Windows popup menu, the menu takes the mouse, which the control whose
+                // click opened it may still hold.
+                menu.Capture = true;
                 while (open)
                 {
                     Application.DoEvents();
