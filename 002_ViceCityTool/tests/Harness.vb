@@ -31,10 +31,6 @@ Friend Module Ui
 
     Private Function StartWorker() As Thread
         Dim t As New Thread(Sub()
-                                ' Without a WinForms SynchronizationContext Mono releases the popup
-                                ' component on the finalizer thread, not through a window that the
-                                ' unloading test domain has already closed.
-                                WindowsFormsSynchronizationContext.AutoInstall = False
                                 For Each stepAction In steps.GetConsumingEnumerable()
                                     stepAction()
                                 Next
