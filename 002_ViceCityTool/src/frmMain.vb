@@ -160,6 +160,10 @@ Public Class frmMain
         Me.oPopUp = Nothing
     End Sub
 
+    Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Me.NotifyIcon1.Dispose()
+    End Sub
+
     Private Sub BackUpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackUpToolStripMenuItem.Click
         BackUp.Show()
     End Sub

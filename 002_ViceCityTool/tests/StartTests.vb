@@ -96,10 +96,14 @@ Public Class PopupMenuTests
     Public Sub TraySchliessenEndsTheProgram()
         StartTests.StartProgram(False)
         Dim left As Integer
+        Dim icon As NotifyIcon = Nothing
         Ui.Run(Sub()
-                   Ui.RightClick(Forms.frmMain.NotifyIcon1)
+                   icon = Forms.frmMain.NotifyIcon1
+                   Ui.RightClick(icon)
                    left = Application.OpenForms.Count
                End Sub, "Schließen")
         Assert.Equal(0, left)
+        ' A disposed tray icon lets go of its image; one left to its finalizer still holds it.
+        Assert.Null(icon.Icon)
     End Sub
 End Class
