@@ -42,8 +42,9 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Runs the step on the UI thread and returns the texts of the message boxes it showed. The
-    ''' answers are taken in turn: a box with a button for the next DialogResult gets that one,
+    ''' Runs the step on the UI thread and returns the texts of the message boxes it showed, and
+    ''' of each popup menu its items, joined by ", " with "-" for a separator. The answers are
+    ''' taken in turn: a box with a button for the next DialogResult gets that one,
     ''' any other box its first button; an open popup menu gets the item whose text is the next
     ''' String, and is closed without a choice when there is none.
     ''' </summary>
@@ -88,6 +89,7 @@ Friend Module Ui
         ' Mono hands the keyboard to an open menu; that is where the popup menu is found.
         Dim menu = TryCast(GetType(Application).GetField("keyboard_capture", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), ToolStripDropDown)
         If menu IsNot Nothing AndAlso menu.Visible Then
+            shown.Add(String.Join(", ", menu.Items.Cast(Of ToolStripItem)().Select(Function(i) If(TypeOf i Is ToolStripSeparator, "-", i.Text))))
             Dim text = If(pending.Count > 0, TryCast(pending.Dequeue(), String), Nothing)
             Dim item = menu.Items.Cast(Of ToolStripItem)().FirstOrDefault(Function(i) i.Text = text)
             If item Is Nothing Then menu.Close() Else item.PerformClick()

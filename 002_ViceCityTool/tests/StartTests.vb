@@ -79,17 +79,24 @@ End Class
 <Collection("Program")>
 Public Class PopupMenuTests
     <Fact>
-    Public Sub NotepadKopierenCopiesTheSelection()
+    Public Sub NotepadKopierenCopiesTheSelectionAndTheNextMenuClosesIt()
         StartTests.StartProgram(False)
         Dim clip As String = Nothing
-        Ui.Run(Sub()
-                   Forms.frmMain.MissionScrToolStripMenuItem.PerformClick()
-                   Forms.frmMission.txtInfo.Text = "Mission 1: Auto holen"
-                   Forms.frmMission.txtInfo.Select(0, 9)
-                   Ui.RightClick(Forms.frmMission.txtInfo)
-                   clip = Clipboard.GetText()
-               End Sub, "Kopieren")
+        Dim closed As Boolean
+        Dim menus = Ui.Run(Sub()
+                               Forms.frmMain.MissionScrToolStripMenuItem.PerformClick()
+                               Dim notepad = Forms.frmMission
+                               notepad.txtInfo.Text = "Mission 1: Auto holen"
+                               notepad.txtInfo.Select(0, 9)
+                               Ui.RightClick(notepad.txtInfo)
+                               clip = Clipboard.GetText()
+                               Ui.RightClick(notepad.txtInfo)
+                               closed = notepad.IsDisposed
+                           End Sub, "Kopieren", "Schließen")
         Assert.Equal("Mission 1", clip)
+        ' Each right-click builds its menu anew: the second shows its own items once.
+        Assert.Equal({"Kopieren, Einfügen, -, Schließen", "Kopieren, Einfügen, -, Schließen"}, menus)
+        Assert.True(closed)
     End Sub
 
     <Fact>

@@ -25,6 +25,9 @@ namespace obroRel.StandIn
 
         private readonly List<Item> items = new List<Item>();
 
+        /// <summary>Set by Show: the next AddItem starts a new menu.</summary>
+        private bool shown;
+
         /// <summary>
         /// Called by libole32.so: a new component, as the IUnknown pointer that COM hands out.
         /// </summary>
@@ -73,10 +76,16 @@ namespace obroRel.StandIn
         }
 
         /// <summary>
-        /// The text "-" adds a separator. sParentKey and oIcon are not used by the program.
+        /// The text "-" adds a separator. sParentKey and oIcon are not used by the program. A menu
+        /// lasts until the next one is built: the first item added after a Show starts it.
         /// </summary>
         public void AddItem(string sText, string sKey, string sParentKey, ref object oIcon, bool bEnabled, bool bChecked)
         {
+            if (this.shown)
+            {
+                this.Clear();
+                this.shown = false;
+            }
             this.items.Add(new Item { Text = sText, Key = sKey, Enabled = bEnabled, Checked = bChecked });
         }
 
@@ -88,6 +97,7 @@ namespace obroRel.StandIn
         {
             int chosen = 0;
             bool open = true;
+            this.shown = true;
             using (ContextMenuStrip menu = new ContextMenuStrip())
             {
                 for (int i = 0; i < this.items.Count; i++)
