@@ -9,6 +9,6 @@ server=$!
 trap 'kill $server' EXIT
 cd 002_ViceCityTool/src/bin/Debug/net48
 # Started by the path that the wizard's restart uses, every start keeps one settings file. The
-# stand-in serves until no program started from this folder runs, the restarted one included.
+# stand-in serves until no program started by that path runs, the restarted one included.
 MONO_IOMAP=all LD_LIBRARY_PATH="$PWD/dlls" http_proxy=http://127.0.0.1:8642 mono '.\ViceCity Tool.exe'
 while pgrep -f '\.\\ViceCity Tool\.exe' >/dev/null; do sleep 1; done

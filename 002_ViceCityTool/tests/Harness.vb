@@ -44,9 +44,9 @@ Friend Module Ui
     ''' <summary>
     ''' Runs the step on the UI thread and returns the texts of the message boxes it showed, and
     ''' of each popup menu its items, joined by ", " with "-" for a separator. The answers are
-    ''' taken in turn: a box with a button for the next DialogResult gets that one,
-    ''' any other box its first button; an open popup menu gets the item whose text is the next
-    ''' String, and is closed without a choice when there is none.
+    ''' taken in turn: a box with a button for the next DialogResult gets that one, any other box
+    ''' its first button; an open popup menu gets the item whose text is the next String, and is
+    ''' closed without a choice when there is none.
     ''' </summary>
     Public Function Run(ByVal stepAction As Action, ByVal ParamArray answers() As Object) As List(Of String)
         Dim shown As New List(Of String)
