@@ -25,7 +25,7 @@ Public Class frmAdmin
                     fiIn = Nothing ' Das FileInfo-Objekt wird sofort wieder frei gegeben.
                 End If
                 ' Hier wird die Datei in ein Byte-Array zwischengespeichert.
-                fsIn = New FileStream(sFile, FileMode.Open) ' Hier wird die Datei geöffnet
+                fsIn = New FileStream(sFile, FileMode.Open, FileAccess.Read) ' Hier wird die Datei geöffnet
                 ' CInt throws on files of 2 GB or more, which returns False; an empty file gives a
                 ' zero-length array.
                 ReDim by(CInt(fsIn.Length - 1)) ' Als Array verwenden wir ein dynamisches Array, welches hier auf die Grösse der Datei festgelegt wird.

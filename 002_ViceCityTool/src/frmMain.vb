@@ -22,7 +22,7 @@ Public Class frmMain
                     oFI = Nothing
                 End If
 
-                Dim sReadFile As New FileStream(sFile, FileMode.Open)
+                Dim sReadFile As New FileStream(sFile, FileMode.Open, FileAccess.Read)
                 ' A VB array bound is the last index, hence the -1. A zero-length file gives an
                 ' empty array.
                 Dim pBuffer(sReadFile.Length - 1) As Byte
@@ -56,7 +56,7 @@ Public Class frmMain
     Function UnzipFile(ByVal sZipFile As String, ByVal sDestFile As String) As Boolean
         Try
             If File.Exists(sZipFile) Then
-                Dim sWriteFile As New FileStream(sZipFile, FileMode.Open)
+                Dim sWriteFile As New FileStream(sZipFile, FileMode.Open, FileAccess.Read)
                 Dim oGZFile As New GZipStream(sWriteFile, CompressionMode.Decompress)
                 Dim pBuffer() As Byte
                 Dim iFileSize As Integer = 0

@@ -11,7 +11,10 @@ Public Class BackUpTests
         File.WriteAllText(Path.Combine(userFiles, "GTAVCsf1.b"), "spielstand")
         Dim shownFolder As String = Nothing
         Settings.vc_userfiles = Path.Combine(work, "fehlt")
-        Dim messages = Ui.Run(Sub()
+        Dim messages As List(Of String)
+        ' The game may have a save open for reading while it is backed up.
+        Using File.Open(Path.Combine(userFiles, "GTAVCsf1.b"), FileMode.Open, FileAccess.Read, FileShare.Read)
+            messages = Ui.Run(Sub()
                                   Forms.frmMain.BackUpToolStripMenuItem.PerformClick()
                                   Forms.BackUp.KryptonButton1.PerformClick()
                                   Forms.BackUp.Close()
@@ -20,6 +23,7 @@ Public Class BackUpTests
                                   shownFolder = Forms.BackUp.KryptonLabel2.Text
                                   Forms.BackUp.KryptonButton1.PerformClick()
                               End Sub)
+        End Using
         Assert.Equal({"Der Ordner """ & Path.Combine(work, "fehlt") & """ existiert nicht!", "2 Dateien gesichert."}, messages)
         Assert.Equal(userFiles, shownFolder)
         Using packed As New GZipStream(File.OpenRead("backup/GTAVCsf1.b.gzip"), CompressionMode.Decompress), reader As New StreamReader(packed)

@@ -15,13 +15,16 @@ Public Class ReadmeTests
     Public Sub AdminPanelPacksTheReadme()
         Ui.NewWorkDir()
         File.Delete("core/Liesmich.gzip")
-        Ui.Run(Sub()
-                   Forms.frmEingabeaufforderung.TextBox1.Text = "open.ACP"
-                   Forms.frmEingabeaufforderung.Show()
-                   Forms.frmEingabeaufforderung.KryptonButton1.PerformClick()
-                   Forms.frmAdmin.KryptonButton1.PerformClick()
-                   Forms.frmAdmin.Close()
-               End Sub)
+        ' Another program may have the readme open for reading; packing only reads it.
+        Using File.Open("core/Liesmich.pdf", FileMode.Open, FileAccess.Read, FileShare.Read)
+            Ui.Run(Sub()
+                       Forms.frmEingabeaufforderung.TextBox1.Text = "open.ACP"
+                       Forms.frmEingabeaufforderung.Show()
+                       Forms.frmEingabeaufforderung.KryptonButton1.PerformClick()
+                       Forms.frmAdmin.KryptonButton1.PerformClick()
+                       Forms.frmAdmin.Close()
+                   End Sub)
+        End Using
         Assert.Equal(ShippedPdf, Gunzip("core/Liesmich.gzip"))
     End Sub
 
@@ -30,10 +33,12 @@ Public Class ReadmeTests
         Ui.NewWorkDir()
         File.Delete("core/Liesmich.pdf")
         Dim unpacked, missing As Boolean
-        Ui.Run(Sub()
-                   unpacked = Forms.frmMain.UnzipFile("core/Liesmich.gzip", "core/Liesmich.pdf")
-                   missing = Forms.frmMain.UnzipFile("core/Fehlt.gzip", "core/Fehlt.pdf")
-               End Sub)
+        Using File.Open("core/Liesmich.gzip", FileMode.Open, FileAccess.Read, FileShare.Read)
+            Ui.Run(Sub()
+                       unpacked = Forms.frmMain.UnzipFile("core/Liesmich.gzip", "core/Liesmich.pdf")
+                       missing = Forms.frmMain.UnzipFile("core/Fehlt.gzip", "core/Fehlt.pdf")
+                   End Sub)
+        End Using
         Assert.True(unpacked)
         Assert.Equal(ShippedPdf, File.ReadAllBytes("core/Liesmich.pdf"))
         Assert.False(missing)
