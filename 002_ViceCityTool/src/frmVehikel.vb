@@ -38,6 +38,7 @@ Public Class frmVehikel
             FS.Close()
         Catch ex As Exception
             MessageBox.Show("Fehler: " & vbNewLine & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Exit Sub
         End Try
 
         If MessageBox.Show("Möchten Sie VCPosition Tool jetzt starten?", "VCPos starten?", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then

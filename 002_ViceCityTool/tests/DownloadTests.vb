@@ -77,10 +77,10 @@ Public Class DownloadTests
                                   Forms.frmUpdate.KryptonButton1.PerformClick()
                                   Forms.frmUpdate.Close()
                               End Sub, DialogResult.No)
-        Assert.Equal(3, messages.Count)
+        ' A failed download offers no start.
+        Assert.Equal(2, messages.Count)
         Assert.StartsWith("Fehler: " & vbNewLine, messages(0))
-        Assert.Equal("Möchten Sie VCPosition Tool jetzt starten?", messages(1))
-        Assert.StartsWith("Fehler: " & vbNewLine, messages(2))
+        Assert.StartsWith("Fehler: " & vbNewLine, messages(1))
         Assert.False(File.Exists("tools/VCPos.exe"))
     End Sub
 End Class
