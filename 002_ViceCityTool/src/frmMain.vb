@@ -215,9 +215,9 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Deletes the extracted readme PDF when the form raises Leave.
+    ''' Deletes the extracted readme PDF when the form raises Leave or closes.
     ''' </summary>
-    Private Sub frmMain_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave
+    Private Sub frmMain_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave, MyBase.FormClosing
         If My.Computer.FileSystem.FileExists("core/Liesmich.pdf") Then
             My.Computer.FileSystem.DeleteFile("core/Liesmich.pdf")
         End If

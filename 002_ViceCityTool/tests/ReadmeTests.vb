@@ -43,4 +43,11 @@ Public Class ReadmeTests
         Assert.Equal(ShippedPdf, File.ReadAllBytes("core/Liesmich.pdf"))
         Assert.False(missing)
     End Sub
+
+    <Fact>
+    Public Sub ClosingTheProgramDeletesTheUnpackedReadme()
+        StartTests.StartProgram(False)
+        Ui.Run(Sub() Forms.frmMain.Close())
+        Assert.False(File.Exists("core/Liesmich.pdf"))
+    End Sub
 End Class
