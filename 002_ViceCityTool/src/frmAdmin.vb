@@ -56,6 +56,7 @@ Public Class frmAdmin
         ' The relative path resolves against the current working directory.
         If My.Computer.FileSystem.FileExists("core/Liesmich.pdf") Then
             Dim pdfZipped As Boolean = ZipFile("core/Liesmich.pdf", "")
+            If Not pdfZipped Then MessageBox.Show("Die Datei konnte nicht komprimiert werden.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
     End Sub
 End Class

@@ -204,6 +204,7 @@ Public Class frmMain
         ' with whatever viewer the shell has associated with it.
         If My.Computer.FileSystem.FileExists("core/Liesmich.gzip") Then
             Dim check As Boolean = UnzipFile("core/Liesmich.gzip", "core/Liesmich.pdf")
+            If Not check Then MessageBox.Show("Die Datei konnte nicht entpackt werden.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
             If My.Computer.FileSystem.FileExists("core/Liesmich.pdf") Then
                 System.Diagnostics.Process.Start("core/Liesmich.pdf")
             End If
