@@ -202,16 +202,21 @@ namespace obroRel
         
         public void Dispose()
         {
-            this.Finalize();
+            this.Cleanup();
             System.GC.SuppressFinalize(this);
         }
         
+        ~__PopUp_EventProvider()
+        {
+            this.Cleanup();
+        }
+        
         /// <summary>
-        /// Unadvises every sink still in the list and releases the connection point. Dispose
-        /// calls it; before the first add_Click and after the last remove_Click there is nothing
-        /// to release.
+        /// Unadvises every sink still in the list and releases the connection point. Dispose and
+        /// the finalizer call it; before the first add_Click and after the last remove_Click there
+        /// is nothing to release.
         /// </summary>
-        public void Finalize()
+        private void Cleanup()
         {
             System.Threading.Monitor.Enter(this);
             try
