@@ -4,7 +4,7 @@ Public Class frmAssistent
     ''' disabled on step 1, so the value never drops below 1.
     ''' </summary>
     Dim Schritt As Integer = 1
-    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Next_Button.Click
+    Private Sub Next_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Next_Button.Click
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Schritt = Schritt + 1
         Select Case Schritt
@@ -82,7 +82,7 @@ Public Class frmAssistent
         Me.Close()
     End Sub
 
-    Private Sub Dialog1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAssistent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

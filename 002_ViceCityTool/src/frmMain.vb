@@ -168,7 +168,7 @@ Public Class frmMain
         BackUp.Show()
     End Sub
 
-    Private Sub KonfigurationbtsAssistentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KonfigurationsAssistentToolStripMenuItem.Click
+    Private Sub KonfigurationsAssistentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KonfigurationsAssistentToolStripMenuItem.Click
         frmAssistent.Show()
     End Sub
 
