@@ -37,11 +37,11 @@ Public Class frmAssistent
 
             ' Must match the combo item text exactly, "Deutsch" or "English".
             If My.Settings.language = "Deutsch" Then
-                Dim [boolean] As Boolean
+                Dim RestartNow As Boolean
 
                 ' Button2 makes "No" the default answer.
-                [boolean] = MessageBox.Show("Sie müssen das Programm neustarten. Jetzt neustarten?", "Neustart", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes
-                If [boolean] = True Then
+                RestartNow = MessageBox.Show("Sie müssen das Programm neustarten. Jetzt neustarten?", "Neustart", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes
+                If RestartNow = True Then
                     ' The code after this call still runs, so the new instance is started after
                     ' the exit request.
                     Application.Exit()
@@ -59,10 +59,10 @@ Public Class frmAssistent
             End If
 
             If My.Settings.language = "English" Then
-                Dim [boolean] As Boolean
+                Dim RestartNow As Boolean
 
-                [boolean] = MessageBox.Show("You must reboot the program. Do yo want to reboot the program now?", "Reboot", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes
-                If [boolean] = True Then
+                RestartNow = MessageBox.Show("You must reboot the program. Do yo want to reboot the program now?", "Reboot", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes
+                If RestartNow = True Then
                     Application.Exit()
                     Dim FileExists As Boolean
                     FileExists = My.Computer.FileSystem.FileExists(".\ViceCity Tool.exe")

@@ -22,17 +22,17 @@ Public Class frmMain
                     oFI = Nothing
                 End If
 
-                Dim sReadFile As New FileStream(sFile, FileMode.Open, FileAccess.Read)
+                Dim oFileStream As New FileStream(sFile, FileMode.Open, FileAccess.Read)
                 ' A VB array bound is the last index, hence the -1. A zero-length file gives an
                 ' empty array.
-                Dim pBuffer(sReadFile.Length - 1) As Byte
-                With sReadFile
+                Dim pBuffer(oFileStream.Length - 1) As Byte
+                With oFileStream
                     .Read(pBuffer, 0, pBuffer.Length)
                     .Close()
                 End With
 
-                sReadFile = New FileStream(sZipFile, FileMode.Create)
-                Dim oGZFile As New GZipStream(sReadFile, Compression.CompressionMode.Compress)
+                oFileStream = New FileStream(sZipFile, FileMode.Create)
+                Dim oGZFile As New GZipStream(oFileStream, Compression.CompressionMode.Compress)
                 With oGZFile
                     .Write(pBuffer, 0, pBuffer.Length)
                     ' Closing the gzip stream writes its final block and trailer, so it must
@@ -40,7 +40,7 @@ Public Class frmMain
                     .Flush()
                     .Close()
                 End With
-                sReadFile.Close()
+                oFileStream.Close()
             End If
             Return True
         Catch ex As Exception
@@ -56,8 +56,8 @@ Public Class frmMain
     Function UnzipFile(ByVal sZipFile As String, ByVal sDestFile As String) As Boolean
         Try
             If File.Exists(sZipFile) Then
-                Dim sWriteFile As New FileStream(sZipFile, FileMode.Open, FileAccess.Read)
-                Dim oGZFile As New GZipStream(sWriteFile, CompressionMode.Decompress)
+                Dim oFileStream As New FileStream(sZipFile, FileMode.Open, FileAccess.Read)
+                Dim oGZFile As New GZipStream(oFileStream, CompressionMode.Decompress)
                 Dim pBuffer() As Byte
                 Dim iFileSize As Integer = 0
                 Dim iReadCount As Integer = 0
@@ -78,7 +78,7 @@ Public Class frmMain
                 ' bound of -1, which is an empty array, so an empty file is written.
                 ReDim Preserve pBuffer(iReadCount - 1)
                 My.Computer.FileSystem.WriteAllBytes(sDestFile, pBuffer, False)
-                sWriteFile.Close()
+                oFileStream.Close()
                 oGZFile.Close()
                 Return True
             End If

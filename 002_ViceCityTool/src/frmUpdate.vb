@@ -9,9 +9,9 @@ Public Class frmUpdate
     ''' </summary>
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
         Try
-            Dim strRequest As Net.HttpWebRequest = Net.HttpWebRequest.Create("http://downloads.example/VCT/version.txt")
-            Dim strResponse As Net.HttpWebResponse = strRequest.GetResponse
-            Dim SR As New System.IO.StreamReader(strResponse.GetResponseStream())
+            Dim request As Net.HttpWebRequest = Net.HttpWebRequest.Create("http://downloads.example/VCT/version.txt")
+            Dim response As Net.HttpWebResponse = request.GetResponse
+            Dim SR As New System.IO.StreamReader(response.GetResponseStream())
             Dim strVersion As String = SR.ReadToEnd.Trim
             SR.Close()
             If strVersion = My.Settings.version Then

@@ -9,7 +9,7 @@ Public Class frmVehikel
     Private Sub DownloadItem()
         Dim buffer(1024) As Byte
         Dim size As Integer
-        Dim strResponse As Net.HttpWebResponse
+        Dim response As Net.HttpWebResponse
 
         ProgressBar1.Value = 0
 
@@ -19,13 +19,13 @@ Public Class frmVehikel
 
 
         Try
-            Dim strRequest As Net.HttpWebRequest = Net.HttpWebRequest.Create("http://downloads.example/VCT/tools/VCPos.exe")
-            strResponse = strRequest.GetResponse
-            ProgressBar1.Maximum = strResponse.ContentLength
+            Dim request As Net.HttpWebRequest = Net.HttpWebRequest.Create("http://downloads.example/VCT/tools/VCPos.exe")
+            response = request.GetResponse
+            ProgressBar1.Maximum = response.ContentLength
 
             Dim FS As New System.IO.FileStream(".\tools\VCPos.exe", IO.FileMode.Create)
 
-            Dim BR As System.IO.BinaryReader = New System.IO.BinaryReader(strResponse.GetResponseStream())
+            Dim BR As System.IO.BinaryReader = New System.IO.BinaryReader(response.GetResponseStream())
             Dim BW As System.IO.BinaryWriter = New System.IO.BinaryWriter(FS)
             Do
                 size = BR.Read(buffer, 0, 1024)
