@@ -32,7 +32,7 @@ Public Class frmMain
                 End With
 
                 oFileStream = New FileStream(sZipFile, FileMode.Create)
-                Dim oGZFile As New GZipStream(oFileStream, Compression.CompressionMode.Compress)
+                Dim oGZFile As New GZipStream(oFileStream, CompressionMode.Compress)
                 With oGZFile
                     .Write(pBuffer, 0, pBuffer.Length)
                     ' Closing the gzip stream writes its final block and trailer, so it must
@@ -59,19 +59,16 @@ Public Class frmMain
                 Dim oFileStream As New FileStream(sZipFile, FileMode.Open, FileAccess.Read)
                 Dim oGZFile As New GZipStream(oFileStream, CompressionMode.Decompress)
                 Dim pBuffer() As Byte
-                Dim iFileSize As Integer = 0
                 Dim iReadCount As Integer = 0
                 Dim iCount As Integer
                 While (True)
-                    ' Each pass grows the buffer to iFileSize + 101 slots, so there is always room
-                    ' for 100 more bytes at offset iReadCount (always equal to iFileSize). For
-                    ' example, after 250 bytes the buffer has 351 slots, and the next read fills
-                    ' 250 to 349.
-                    ReDim Preserve pBuffer(iFileSize + 100)
+                    ' Each pass grows the buffer to iReadCount + 101 slots, so there is always
+                    ' room for 100 more bytes at offset iReadCount. For example, after 250 bytes
+                    ' the buffer has 351 slots, and the next read fills 250 to 349.
+                    ReDim Preserve pBuffer(iReadCount + 100)
                     iCount = oGZFile.Read(pBuffer, iReadCount, 100)
                     If iCount = 0 Then Exit While
                     iReadCount += iCount
-                    iFileSize += iCount
                 End While
 
                 ' This trims the buffer to the exact byte count. An empty payload gives an upper
