@@ -13,14 +13,14 @@ Public Class frmAssistent
                 pnlSTEP1.Hide()
                 pnlSTEP2.Show()
                 TitlTitel.Text = "Paths - Pfade"
-                TitlBeschr.Text = "Select the paths" + Chr(13) + Chr(10) + "Bitte wählen Sie die Pfäde aus"
+                TitlBeschr.Text = "Select the paths" + vbCrLf + "Bitte wählen Sie die Pfäde aus"
             Case 3
                 Back_Button.Enabled = True
                 Next_Button.Text = "End - Ende"
                 pnlSTEP2.Hide()
                 pnlFINISH.Show()
                 TitlTitel.Text = "Finish - Fertig"
-                TitlBeschr.Text = "You have finished the konfiguration successful" + Chr(13) + Chr(10) + "Sie haben die Konfiguration erfolgreich abgeschlossen"
+                TitlBeschr.Text = "You have finished the konfiguration successful" + vbCrLf + "Sie haben die Konfiguration erfolgreich abgeschlossen"
         End Select
         ' Case 3 sets this text during the same click, so the settings are saved and the form
         ' closed on the click that moves from step 2 to step 3.
@@ -52,7 +52,7 @@ Public Class frmAssistent
                     If FileExists = True Then
                         System.Diagnostics.Process.Start(".\ViceCity Tool.exe")
                     Else
-                        MsgBox("Programm konnte nicht neu gestartet werden." + Chr(13) + "Sie müssen es manuell neustarten.")
+                        MsgBox("Programm konnte nicht neu gestartet werden." + vbCr + "Sie müssen es manuell neustarten.")
                     End If
 
                 End If
@@ -69,7 +69,7 @@ Public Class frmAssistent
                     If FileExists = True Then
                         System.Diagnostics.Process.Start(".\ViceCity Tool.exe")
                     Else
-                        MsgBox("The program can not reboot automatic." + Chr(13) + "You must reboot the program manually.")
+                        MsgBox("The program can not reboot automatic." + vbCr + "You must reboot the program manually.")
                     End If
 
                 End If
@@ -94,13 +94,13 @@ Public Class frmAssistent
                 pnlSTEP2.Hide()
                 pnlSTEP1.Show()
                 TitlTitel.Text = "Language - Sprache"
-                TitlBeschr.Text = "Please select your desired language" + Chr(13) + Chr(10) + "Bitte wählen Sie ihre geünschte Sprache"
+                TitlBeschr.Text = "Please select your desired language" + vbCrLf + "Bitte wählen Sie ihre geünschte Sprache"
             Case 2
                 Next_Button.Text = "Next - Weiter"
                 pnlFINISH.Hide()
                 pnlSTEP2.Show()
                 TitlTitel.Text = "Paths - Pfade"
-                TitlBeschr.Text = "Select the paths" + Chr(13) + Chr(10) + "Bitte wählen Sie die Pfade aus"
+                TitlBeschr.Text = "Select the paths" + vbCrLf + "Bitte wählen Sie die Pfade aus"
         End Select
     End Sub
 

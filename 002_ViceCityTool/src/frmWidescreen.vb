@@ -2,8 +2,8 @@ Public Class frmWidescreen
 
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
         ' Appends to the editor text, never replaces it: "An" writes toggle_widescreen 1, "Aus"
-        ' writes 0, ending with Chr(13) only.
-        If RadioButton1.Checked = True Then frmMain.RichTextBox2.Text += "02A3: toggle_widescreen 1" & Chr(13) Else frmMain.RichTextBox2.Text += "02A3: toggle_widescreen 0" & Chr(13)
+        ' writes 0, ending with vbCr only.
+        If RadioButton1.Checked = True Then frmMain.RichTextBox2.Text += "02A3: toggle_widescreen 1" & vbCr Else frmMain.RichTextBox2.Text += "02A3: toggle_widescreen 0" & vbCr
         Me.Close()
     End Sub
 
