@@ -252,7 +252,7 @@ namespace obroRel
     /// Click to __PopUp_EventProvider, which wires them to the component's connection point.
     /// </summary>
     [ComVisible(false)]
-    [TypeLibType(((short)(16)))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [ComEventInterface(typeof(__PopUp), typeof(__PopUp_EventProvider))]
     public interface __PopUp_Event
     {
@@ -270,14 +270,13 @@ namespace obroRel
     }
     
     /// <summary>
-    /// The type library flags 11 are FAppObject, FCanCreate and FPreDeclId. Because DefaultMember
-    /// is Init, a late-bound call with no member name goes to Init.
+    /// Because DefaultMember is Init, a late-bound call with no member name goes to Init.
     /// </summary>
     [ComImport()]
     [DefaultMember("Init")]
-    [TypeLibType(((short)(11)))]
+    [TypeLibType(TypeLibTypeFlags.FAppObject | TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FPreDeclId)]
     [Guid("22894B1D-83A5-42FE-8918-BB1423243AB0")]
-    [ClassInterface(((short)(0)))]
+    [ClassInterface(ClassInterfaceType.None)]
     public class InitClass : _Init, Init
     {
         
@@ -287,13 +286,12 @@ namespace obroRel
     }
     
     /// <summary>
-    /// Flag 16 marks this interface as hidden in the type library. Its single method, Init, carries
-    /// DispId 0, which makes it the default member.
+    /// Its single method, Init, carries DispId 0, which makes it the default member.
     /// </summary>
     [ComImport()]
     [DefaultMember("Init")]
     [Guid("55D7FDE3-C533-4E49-BE10-B2C729C72684")]
-    [TypeLibType(((short)(16)))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public interface Init___v0
     {
         [DispId(0)]
@@ -330,9 +328,9 @@ namespace obroRel
     /// ties the Click event to __PopUp.
     /// </summary>
     [ComImport()]
-    [TypeLibType(((short)(2)))]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
     [Guid("52B055A7-4E2D-4FDC-AAD3-990190C0F88F")]
-    [ClassInterface(((short)(0)))]
+    [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("obroRel.__PopUp\0\0")]
     public class PopUpClass : _PopUp, PopUp, __PopUp_Event
     {
@@ -385,9 +383,9 @@ namespace obroRel
         public virtual extern string get_KeyFromID([In()] int nID);
         
         /// <summary>
-        /// TypeLibFunc flag 64 hides Init from type library browsers. It can still be called.
+        /// FHidden hides Init from type library browsers. It can still be called.
         /// </summary>
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         [DispId(1610809386)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern bool Init([In()] [MarshalAs(UnmanagedType.BStr)] string sInit);
@@ -610,7 +608,7 @@ namespace obroRel
     
     [ComImport()]
     [Guid("8C632581-65B0-46BB-BC13-56782AE1767B")]
-    [TypeLibType(((short)(16)))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public interface PopUp___v0
     {
         
@@ -859,7 +857,7 @@ namespace obroRel
         [return: MarshalAs(UnmanagedType.BStr)]
         string get_KeyFromID([In()] int nID);
         
-        [TypeLibFunc(((short)(64)))]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden)]
         [DispId(1610809386)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         bool Init([In()] [MarshalAs(UnmanagedType.BStr)] string sInit);

@@ -10,7 +10,7 @@ namespace obroRel
     /// Dual interface carrying the full property set. _PopUp repeats its methods under the same
     /// DispIds, and those ids must match in both for late-bound calls to reach the same member.
     /// </summary>
-    [ComImport, TypeLibType(0x10), Guid("CA94419E-B674-435E-A44D-63598DD83A08")]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FHidden), Guid("CA94419E-B674-435E-A44D-63598DD83A08")]
     public interface PopUp___v1
     {
         [DispId(0x68030024)]
@@ -102,10 +102,9 @@ namespace obroRel
         [return: MarshalAs(UnmanagedType.BStr)]
         string get_KeyFromID([In] int nID);
         /// <summary>
-        /// TypeLibFunc 0x40 marks this method hidden in the type library; it is also the default
-        /// member of _Init.
+        /// This method is hidden in the type library; it is also the default member of _Init.
         /// </summary>
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6003002A), TypeLibFunc(0x40)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6003002A), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         bool Init([In, MarshalAs(UnmanagedType.BStr)] string sInit);
 
         /// <summary>
@@ -119,14 +118,14 @@ namespace obroRel
     /// <summary>
     /// DefaultMember lets late-bound callers invoke Init without naming it, through DispId 0.
     /// </summary>
-    [TypeLibType(0x10d0), ComImport, Guid("239F1E91-69A2-4E2C-ACAA-34A7FE515AF7"), DefaultMember("Init")]
+    [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable), ComImport, Guid("239F1E91-69A2-4E2C-ACAA-34A7FE515AF7"), DefaultMember("Init")]
     public interface _Init
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0)]
         bool Init([In, MarshalAs(UnmanagedType.BStr)] string sInit);
     }
 
-    [TypeLibType(0x10d0), Guid("0A8DCB2A-6070-48C6-B813-0E04A8AF7075"), ComImport]
+    [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable), Guid("0A8DCB2A-6070-48C6-B813-0E04A8AF7075"), ComImport]
     public interface _PopUp
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x60030027)]
@@ -142,7 +141,7 @@ namespace obroRel
         [DispId(0x68030015), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), SpecialName]
         [return: MarshalAs(UnmanagedType.BStr)]
         string get_KeyFromID([In] int nID);
-        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6003002A), TypeLibFunc(0x40)]
+        [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0x6003002A), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         bool Init([In, MarshalAs(UnmanagedType.BStr)] string sInit);
     }
 
@@ -157,7 +156,7 @@ namespace obroRel
     /// Source interface for events, dispatched through IDispatch only; the component calls Click by
     /// DispId 1, so that id must not change.
     /// </summary>
-    [ComImport, TypeLibType(0x1090), Guid("569702E6-40CB-4B81-AEA0-3953AE441054"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable), Guid("569702E6-40CB-4B81-AEA0-3953AE441054"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface __PopUp
     {
         /// <summary>
