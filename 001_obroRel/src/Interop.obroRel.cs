@@ -32,11 +32,11 @@ namespace obroRel
         /// The component raises this event. Without a delegate it does nothing, so an event that
         /// arrives mid-subscription is dropped instead of throwing.
         /// </summary>
-        public void Click(int a, string b)
+        public void Click(int Index, string Key)
         {
-            if ((this.m_ClickDelegate != null))
+            if (this.m_ClickDelegate != null)
             {
-                this.m_ClickDelegate(a, b);
+                this.m_ClickDelegate(Index, Key);
             }
         }
         
@@ -70,23 +70,7 @@ namespace obroRel
             System.Runtime.InteropServices.ComTypes.IConnectionPoint pCP = null;
             // This is the IID of the outgoing event interface. It must match the source interface
             // the component exposes, or FindConnectionPoint fails.
-            System.Guid pOut = new System.Guid(new byte[] {
-                    230,
-                    2,
-                    151,
-                    86,
-                    203,
-                    64,
-                    129,
-                    75,
-                    174,
-                    160,
-                    57,
-                    83,
-                    174,
-                    68,
-                    16,
-                    84});
+            System.Guid pOut = typeof(__PopUp).GUID;
             this.m_ConnectionPointContainer.FindConnectionPoint(ref pOut, out pCP);
             this.m_ConnectionPoint = pCP;
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -103,7 +87,7 @@ namespace obroRel
             {
                 // The connection point is null before the first subscription and after the last
                 // removal. Either state sends the call back through Init.
-                if ((this.m_ConnectionPoint == null))
+                if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
@@ -135,27 +119,26 @@ namespace obroRel
             {
                 // The list is null before any subscription and after the last one has been
                 // removed. Removal is then a no-op.
-                if ((this.m_aEventSinkHelpers != null))
+                if (this.m_aEventSinkHelpers != null)
                 {
                     int count = this.m_aEventSinkHelpers.Count;
                     int index = 0;
                     // count is read once before the loop. The loop breaks right after any
                     // RemoveAt, so the shifted indices are never walked.
-                    if ((0 < count))
+                    if (0 < count)
                     {
                         do
                         {
-                            __PopUp_SinkHelper sinkHelper = ((__PopUp_SinkHelper)(this.m_aEventSinkHelpers[index]));
+                            __PopUp_SinkHelper sinkHelper = (__PopUp_SinkHelper)this.m_aEventSinkHelpers[index];
                             // Delegate equality compares target and method. A new delegate built
                             // from the same method and instance therefore matches.
-                            if (((sinkHelper.m_ClickDelegate != null) 
-                                        && (sinkHelper.m_ClickDelegate.Equals(handler) != false)))
+                            if (sinkHelper.m_ClickDelegate != null && sinkHelper.m_ClickDelegate.Equals(handler))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(index);
                                 this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
                                 // count is the size before removal. A value above 1 means other
                                 // sinks remain, so the connection point stays in use.
-                                if ((1 < count))
+                                if (1 < count)
                                 {
                                     break;
                                 }
@@ -167,9 +150,9 @@ namespace obroRel
                                 this.m_aEventSinkHelpers = null;
                                 break;
                             }
-                            index = (index + 1);
+                            index = index + 1;
                         }
-                        while ((index < count));
+                        while (index < count);
                     }
                 }
             }
@@ -183,9 +166,9 @@ namespace obroRel
         /// The argument must be the component instance. The cast to IConnectionPointContainer
         /// throws InvalidCastException if it does not implement that interface.
         /// </summary>
-        public __PopUp_EventProvider(object obj0)
+        public __PopUp_EventProvider(object component)
         {
-            this.m_ConnectionPointContainer = ((System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)(obj0));
+            this.m_ConnectionPointContainer = (System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)component;
         }
         
         event __PopUp_ClickEventHandler __PopUp_Event.Click
@@ -221,19 +204,19 @@ namespace obroRel
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((this.m_ConnectionPoint != null))
+                if (this.m_ConnectionPoint != null)
                 {
                     int count = this.m_aEventSinkHelpers.Count;
                     int index = 0;
-                    if ((0 < count))
+                    if (0 < count)
                     {
                         do
                         {
-                            __PopUp_SinkHelper sinkHelper = ((__PopUp_SinkHelper)(this.m_aEventSinkHelpers[index]));
+                            __PopUp_SinkHelper sinkHelper = (__PopUp_SinkHelper)this.m_aEventSinkHelpers[index];
                             this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                            index = (index + 1);
+                            index = index + 1;
                         }
-                        while ((index < count));
+                        while (index < count);
                     }
                     Marshal.ReleaseComObject(this.m_ConnectionPoint);
                     this.m_ConnectionPoint = null;
